@@ -1,0 +1,99 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmIndividual
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource
+        Me.PIndividualBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.rptSchDataSet = New Global.ObviRa.rptSchDataSet
+        Me.PTitleBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer
+        Me.PIndividualTableAdapter = New Global.ObviRa.rptSchDataSetTableAdapters.PIndividualTableAdapter
+        Me.PTitleTableAdapter = New Global.ObviRa.rptSchDataSetTableAdapters.PTitleTableAdapter
+        CType(Me.PIndividualBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.rptSchDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PTitleBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PIndividualBindingSource
+        '
+        Me.PIndividualBindingSource.DataMember = "PIndividual"
+        Me.PIndividualBindingSource.DataSource = Me.rptSchDataSet
+        '
+        'rptSchDataSet
+        '
+        Me.rptSchDataSet.DataSetName = "rptSchDataSet"
+        Me.rptSchDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'PTitleBindingSource
+        '
+        Me.PTitleBindingSource.DataMember = "PTitle"
+        Me.PTitleBindingSource.DataSource = Me.rptSchDataSet
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "rptSchDataSet_PIndividual"
+        ReportDataSource1.Value = Me.PIndividualBindingSource
+        ReportDataSource2.Name = "rptSchDataSet_PTitle"
+        ReportDataSource2.Value = Me.PTitleBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "ObviRa.Report2.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.ShowExportButton = False
+        Me.ReportViewer1.Size = New System.Drawing.Size(789, 373)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'PIndividualTableAdapter
+        '
+        Me.PIndividualTableAdapter.ClearBeforeFill = True
+        '
+        'PTitleTableAdapter
+        '
+        Me.PTitleTableAdapter.ClearBeforeFill = True
+        '
+        'frmIndividual
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(789, 373)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmIndividual"
+        Me.ShowIcon = False
+        Me.Text = "Individual Report"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.PIndividualBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.rptSchDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PTitleBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents PIndividualBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents rptSchDataSet As Global.ObviRa.rptSchDataSet
+    Friend WithEvents PIndividualTableAdapter As Global.ObviRa.rptSchDataSetTableAdapters.PIndividualTableAdapter
+    Friend WithEvents PTitleBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PTitleTableAdapter As Global.ObviRa.rptSchDataSetTableAdapters.PTitleTableAdapter
+End Class
