@@ -81,7 +81,7 @@ Public Class clsExcel
             ExcelAppsExist = False
         Finally
             If Not (oEXCEL Is Nothing) Then
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(oEXCEL)
+                If System.Runtime.InteropServices.Marshal.IsComObject(oEXCEL) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(oEXCEL)
                 ' Collect and then wait for finalizers so the released COM wrappers are finalized
                 ' and the Excel process can exit.
                 System.GC.Collect()
@@ -384,7 +384,7 @@ Public Class clsExcel
             .Quit()
         End With
         ' Releasing the COM reference lets the Excel process end after Quit.
-        System.Runtime.InteropServices.Marshal.ReleaseComObject(oEXCEL)
+        If System.Runtime.InteropServices.Marshal.IsComObject(oEXCEL) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(oEXCEL)
         GC.Collect()
         oEXCEL = Nothing
 

@@ -8,11 +8,12 @@ Public Class frmIndividualQ120
     End Sub
 
     ''' <summary>
-    ''' Only PIndividual is filled here, so the bound PTitle source stays empty.
+    ''' Both bound report sources are filled, so the heading comes from PTitle.
     ''' </summary>
     Private Sub frmIndividualQ120_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set before RefreshReport so the first render can load external images.
         Me.ReportViewer1.LocalReport.EnableExternalImages = True
+        Me.PTitleTableAdapter.Fill(Me.rptSchDataSet.PTitle)
         Me.PIndividualTableAdapter.Fill(Me.rptSchDataSet.PIndividual)
 
         Me.ReportViewer1.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
