@@ -1,3 +1,5 @@
+Imports System.Diagnostics
+
 ''' <summary>
 ''' Base of the tests that show the program's forms under Xvfb: the program's modal dialogs are driven
 ''' by steps that a timer runs on the test's thread while they are open, and every form still open is
@@ -8,6 +10,7 @@ Public MustInherit Class FormsTest
 
     Private ReadOnly mSteps As New Queue(Of Tuple(Of Func(Of Form, Boolean), Action(Of Form)))
     Private WithEvents mTimer As New Timer With {.Interval = 50}
+    Private ReadOnly mWaiting As New Stopwatch
 
     Shared Sub New()
         WindowsFormsSynchronizationContext.AutoInstall = False
@@ -20,6 +23,7 @@ Public MustInherit Class FormsTest
 
     Protected Sub OnDialog(ByVal pMatch As Func(Of Form, Boolean), ByVal pAction As Action(Of Form))
         mSteps.Enqueue(Tuple.Create(pMatch, pAction))
+        mWaiting.Restart()
         mTimer.Start()
     End Sub
 
@@ -34,9 +38,22 @@ Public MustInherit Class FormsTest
             mTimer.Stop()
             Return
         End If
+        ' A step that never finds its form closes every form, so that the test ends and fails.
+        If mWaiting.Elapsed.TotalSeconds > 30 Then
+            mTimer.Stop()
+            Application.OpenForms.Cast(Of Form).ToList().ForEach(Sub(f) f.Close())
+            Return
+        End If
         For Each mForm As Form In Application.OpenForms.Cast(Of Form).ToList()
             If mForm.Visible AndAlso mSteps.Peek().Item1.Invoke(mForm) Then
-                mSteps.Dequeue().Item2.Invoke(mForm)
+                ' The step runs after this tick, so that a dialog it opens gets ticks of its own.
+                Dim mAction As Action(Of Form) = mSteps.Dequeue().Item2
+                mTimer.Stop()
+                mForm.BeginInvoke(New MethodInvoker(Sub()
+                                                        mWaiting.Restart()
+                                                        mTimer.Start()
+                                                        mAction.Invoke(mForm)
+                                                    End Sub))
                 Return
             End If
         Next
@@ -58,6 +75,8 @@ Public MustInherit Class FormsTest
 
     Public Sub Dispose() Implements IDisposable.Dispose
         mTimer.Dispose()
+        ' Messages still queued for the forms, such as a paint, are handled while the forms are there.
+        Application.DoEvents()
         For Each mForm As Form In Application.OpenForms.Cast(Of Form).ToList()
             mForm.Close()
         Next

@@ -15,6 +15,8 @@ Friend Module TestData
         Dim mFolder As String = Path.Combine(Path.GetTempPath(), "ObviRa.Tests", Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(mFolder)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "rptSch.db"), Path.Combine(mFolder, "rptSch.db"))
+        ' The pool keys connections by the connection string, in which |DataDirectory| is not expanded.
+        SqliteConnection.ClearAllPools()
         AppDomain.CurrentDomain.SetData("DataDirectory", mFolder)
         ObviRa.modMain.INIfileName = Path.Combine(mFolder, "ObviRa.ini")
         Return mFolder
