@@ -91,7 +91,6 @@ Public Class frmMain
     ''' </summary>
     Private Function SelectByClassBand(ByVal pTable As DataTable) As String
         Dim frmCB As New frmClassBandList
-        Dim frmStud As New frmCBStudList
         Dim mListed As New HashSet(Of String)
 
         For Each mRow As DataRow In pTable.Rows
@@ -101,11 +100,9 @@ Public Class frmMain
             If Not frmCB.chkBSELECT.Items.Contains(mBand) Then frmCB.chkBSELECT.Items.Add(mBand)
         Next
         frmCB.ShowDialog(Me)
-        If Not frmCB.OK Then
-            frmStud.Dispose()
-            Return Nothing
-        End If
+        If Not frmCB.OK Then Return Nothing
 
+        Dim frmStud As New frmCBStudList
         For Each mRow As DataRow In pTable.Rows
             Dim mClass As String = mRow("StudClass").ToString.Trim
             Dim mBand As String = mRow("StudBand").ToString.Trim

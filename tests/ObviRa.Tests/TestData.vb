@@ -36,6 +36,15 @@ Friend Module TestData
         End Using
     End Sub
 
+    ''' <summary>A small PNG picture in pFolder.</summary>
+    Friend Function NewPicture(ByVal pFolder As String) As String
+        Dim mPicture As String = Path.Combine(pFolder, "student.png")
+        Using mBitmap As New Drawing.Bitmap(30, 40)
+            mBitmap.Save(mPicture, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return mPicture
+    End Function
+
     Friend Sub AddStudent(ByVal pClass As String, ByVal pBand As String, ByVal pName As String, Optional ByVal pMarks As String = "50", Optional ByVal pImage As String = "")
         Execute("INSERT INTO PIndividual (ClassName, StudentNo, StudentName, Subject, Marks, Test, ""01"", ""120"", ImageFile, StudClass, StudBand) " &
                 "VALUES ('Form', $1, $1, 'Maths', $2, 'Mid Term', 'A', 'D', $3, $4, $5)", pName, pMarks, pImage, pClass, pBand)

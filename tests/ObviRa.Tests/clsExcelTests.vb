@@ -113,10 +113,7 @@ Public Class clsExcelTests
 
     <Fact>
     Public Sub PictureIsPlacedAtTheCellAndAMissingFileIsSkipped()
-        Dim mPicture As String = Path.Combine(mFolder, "alice.png")
-        Using mBitmap As New Drawing.Bitmap(30, 40)
-            mBitmap.Save(mPicture, Drawing.Imaging.ImageFormat.Png)
-        End Using
+        Dim mPicture As String = TestData.NewPicture(mFolder)
         xl.InsertPicture("C5", mPicture, "90", 45, 60)
         xl.InsertPicture("E5", Path.Combine(mFolder, "missing.png"), "", 45, 60)
 

@@ -89,10 +89,7 @@ Public Class frmMainTests
 
     <Fact>
     Public Sub ExportToExcelSavesTheChosenRowsWithTheirPictures()
-        Dim mPicture As String = Path.Combine(mFolder, "alice.png")
-        Using mBitmap As New Drawing.Bitmap(30, 40)
-            mBitmap.Save(mPicture, Drawing.Imaging.ImageFormat.Png)
-        End Using
+        Dim mPicture As String = TestData.NewPicture(mFolder)
         TestData.AddStudent("1A", "Gold", "Alice", "85", mPicture)
         TestData.AddStudent("1B", "Silver", "Ben", "72", mPicture)
         Dim mFile As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Individual Report with Image.xlsx")
