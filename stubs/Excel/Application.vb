@@ -266,6 +266,18 @@ Namespace Excel
             End Get
         End Property
 
+        Private ReadOnly Property LastColumn As Integer
+            Get
+                Return XL.RangeAddress.LastAddress.ColumnNumber
+            End Get
+        End Property
+
+        Private ReadOnly Property LastRow As Integer
+            Get
+                Return XL.RangeAddress.LastAddress.RowNumber
+            End Get
+        End Property
+
         Public Sub [Select]()
             Sheet.Selection = Me
         End Sub
@@ -328,14 +340,14 @@ Namespace Excel
         ''' <summary>Column width in characters.</summary>
         Public WriteOnly Property ColumnWidth As Double
             Set(ByVal value As Double)
-                Sheet.XL.Columns(FirstColumn, XL.RangeAddress.LastAddress.ColumnNumber).Width = value
+                Sheet.XL.Columns(FirstColumn, LastColumn).Width = value
             End Set
         End Property
 
         ''' <summary>Row height in points.</summary>
         Public WriteOnly Property RowHeight As Double
             Set(ByVal value As Double)
-                Sheet.XL.Rows(FirstRow, XL.RangeAddress.LastAddress.RowNumber).Height = value
+                Sheet.XL.Rows(FirstRow, LastRow).Height = value
             End Set
         End Property
 
@@ -379,14 +391,14 @@ Namespace Excel
 
         Public ReadOnly Property EntireColumn As Range
             Get
-                Return New Range(Sheet, Sheet.XL.Range(1, FirstColumn, XLHelper.MaxRowNumber, XL.RangeAddress.LastAddress.ColumnNumber))
+                Return New Range(Sheet, Sheet.XL.Range(1, FirstColumn, XLHelper.MaxRowNumber, LastColumn))
             End Get
         End Property
 
         ''' <summary>Fits the width of each used column of the range to its contents.</summary>
         Public Sub AutoFit()
             For Each mColumn As IXLColumn In Sheet.XL.ColumnsUsed()
-                If mColumn.ColumnNumber() >= FirstColumn AndAlso mColumn.ColumnNumber() <= XL.RangeAddress.LastAddress.ColumnNumber Then mColumn.AdjustToContents()
+                If mColumn.ColumnNumber() >= FirstColumn AndAlso mColumn.ColumnNumber() <= LastColumn Then mColumn.AdjustToContents()
             Next
         End Sub
     End Class
@@ -600,13 +612,16 @@ Namespace Excel
 
         Private Sub Place()
             Dim mColumn As Integer = 1, mRow As Integer = 1
-            While Sheet.ColumnLeft(mColumn + 1) <= mLeft
+            Dim mColumnLeft As Double = 0, mRowTop As Double = 0
+            While mColumnLeft + Sheet.ColumnPoints(mColumn) <= mLeft
+                mColumnLeft += Sheet.ColumnPoints(mColumn)
                 mColumn += 1
             End While
-            While Sheet.RowTop(mRow + 1) <= mTop
+            While mRowTop + Sheet.XL.Row(mRow).Height <= mTop
+                mRowTop += Sheet.XL.Row(mRow).Height
                 mRow += 1
             End While
-            XL.MoveTo(Sheet.XL.Cell(mRow, mColumn), CInt((mLeft - Sheet.ColumnLeft(mColumn)) / 0.75), CInt((mTop - Sheet.RowTop(mRow)) / 0.75))
+            XL.MoveTo(Sheet.XL.Cell(mRow, mColumn), CInt((mLeft - mColumnLeft) / 0.75), CInt((mTop - mRowTop) / 0.75))
         End Sub
     End Class
 
