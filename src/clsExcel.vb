@@ -37,20 +37,22 @@ Public Class clsExcel
 
     ''' <summary>
     ''' Reads the CurVer default value under HKEY_CLASSES_ROOT\Excel.Application. For example,
-    ''' "Excel.Application.16" gives 16, which selects ".xlsx" and format 51. The Excel.Application
-    ''' key and its CurVer subkey must exist, or OpenSubKey returns Nothing and the next call
-    ''' throws.
+    ''' "Excel.Application.16" gives 16, which selects ".xlsx" and format 51. Without the key, as
+    ''' where Excel is not installed, the version is 0 and ExcelAppsExist reports the missing
+    ''' application.
     ''' </summary>
     Public Function ExcelVersion() As Short
         Dim regKey As Microsoft.Win32.RegistryKey
         Dim mKey As String
-        Dim mVersion As String
+        Dim mVersion As String = ""
         Dim dValue As Short
 
         mKey = "Excel.Application"
-        regKey = My.Computer.Registry.ClassesRoot.OpenSubKey(mKey, False)
-        regKey = regKey.OpenSubKey("CurVer", False)
-        mVersion = regKey.GetValue("").ToString
+        regKey = My.Computer.Registry.ClassesRoot.OpenSubKey(mKey & "\CurVer", False)
+        If Not (regKey Is Nothing) Then
+            mVersion = regKey.GetValue("").ToString
+            regKey.Close()
+        End If
         ' The prefix match ignores case. Val returns 0 for text that does not start with a number,
         ' which falls into the ".xls" branch.
         dValue = Val(Replace(mVersion, "Excel.Application.", "", 1, -1, CompareMethod.Text))
@@ -73,7 +75,6 @@ Public Class clsExcel
 
         Try
             oEXCEL = CreateObject("Excel.Application")
-            oEXCEL = GetObject(, "Excel.Application")
             If Not (oEXCEL.Workbooks Is Nothing) Then oEXCEL.Workbooks.Close()
             If Not (oEXCEL Is Nothing) Then oEXCEL.Quit()
         Catch ex As Exception
@@ -147,9 +148,10 @@ Public Class clsExcel
         End With
     End Sub
 
-    Public Sub CopyPasteCell(ByVal pSourceSheet As String, ByVal pSourceCellRange As String, ByVal pTargetSheet As String, ByVal pTargetCellRange As String)
+    Public Sub CopyPasteCell(ByVal pSourceSheet As String, ByVal pSourceCellRange As String, ByVal pTargetSheet As String, ByVal pTargetCellRange As String, Optional ByVal pRetry As Boolean = True)
         Try
-            ' On any exception the whole copy is repeated with the same arguments.
+            ' On an exception the whole copy is repeated once with the same arguments; a second
+            ' exception is passed on to the caller.
             Clipboard.Clear()
             With oEXCEL
                 .Sheets(pSourceSheet).Select()
@@ -162,24 +164,24 @@ Public Class clsExcel
                 System.Threading.Thread.Sleep(100)
                 .ActiveSheet.Paste()
             End With
-        Catch ex As Exception
-            CopyPasteCell(pSourceSheet, pSourceCellRange, pTargetSheet, pTargetCellRange)
+        Catch ex As Exception When pRetry
+            CopyPasteCell(pSourceSheet, pSourceCellRange, pTargetSheet, pTargetCellRange, False)
         End Try
     End Sub
 
-    Public Sub PasteCell(ByVal pCell As String, ByVal pValue As Object)
+    Public Sub PasteCell(ByVal pCell As String, ByVal pValue As Object, Optional ByVal pRetry As Boolean = True)
         Try
             Clipboard.Clear()
             Clipboard.SetText(pValue)
             oEXCEL.Range(pCell).Select()
             System.Threading.Thread.Sleep(100)
             oEXCEL.ActiveSheet.Paste()
-        Catch ex As Exception
-            PasteCell(pCell, pValue)
+        Catch ex As Exception When pRetry
+            PasteCell(pCell, pValue, False)
         End Try
     End Sub
 
-    Public Sub PasteCell(ByVal pTargetSheet As String, ByVal pCell As String, ByVal pValue As Object)
+    Public Sub PasteCell(ByVal pTargetSheet As String, ByVal pCell As String, ByVal pValue As Object, Optional ByVal pRetry As Boolean = True)
         Try
             Clipboard.Clear()
             Clipboard.SetText(pValue)
@@ -187,19 +189,20 @@ Public Class clsExcel
             oEXCEL.Range(pCell).Select()
             System.Threading.Thread.Sleep(100)
             oEXCEL.ActiveSheet.Paste()
-        Catch ex As Exception
-            PasteCell(pTargetSheet, pCell, pValue)
+        Catch ex As Exception When pRetry
+            PasteCell(pTargetSheet, pCell, pValue, False)
         End Try
     End Sub
 
     Public Sub InsertHeader(ByVal pHdr As String, ByVal pLoc As String)
+        ' A header starting with a digit would join the size code below ("&102"), so a space
+        ' comes first.
+        If IsNumeric(Left(pHdr, 1)) Then pHdr = " " & pHdr
         With oEXCEL
             With .ActiveSheet.PageSetup
                 If pLoc = "Left" Then
                     ' &"Arial,Bold" sets the font and &10 sets a 10 point size; the center header
-                    ' uses 13. A header starting with a digit joins the size code: "2" would give
-                    ' "&102" and be read as a larger size. pLoc is compared case-sensitively, so
-                    ' any other value sets nothing.
+                    ' uses 13. pLoc is compared case-sensitively, so any other value sets nothing.
                     .LeftHeader = "&""Arial,Bold""&10" + pHdr
                 ElseIf pLoc = "Center" Then
                     .CenterHeader = "&""Arial,Bold""&13" + pHdr
@@ -219,6 +222,7 @@ Public Class clsExcel
     End Sub
 
     Public Sub InsertFooter(ByVal pFooter As String, ByVal pLoc As String)
+        If IsNumeric(Left(pFooter, 1)) Then pFooter = " " & pFooter
         With oEXCEL
             With .ActiveSheet.PageSetup
                 If pLoc = "Left" Then
@@ -330,8 +334,8 @@ Public Class clsExcel
     Public Sub SetSheetVisible(ByVal pSheetName As String, ByVal pShow As Boolean)
         With oEXCEL
             .Sheets(pSheetName).Select() 'Need this TO AVOID selected sheet invisible
-            ' Every selected sheet is hidden. Excel refuses to hide the last visible sheet.
-            .ActiveWindow.SelectedSheets.Visible = False
+            ' Every selected sheet is shown or hidden. Excel refuses to hide the last visible sheet.
+            .ActiveWindow.SelectedSheets.Visible = pShow
         End With
     End Sub
 
@@ -359,34 +363,35 @@ Public Class clsExcel
         Application.DoEvents()
 
         oEXCEL = CreateObject("Excel.Application")
-        oEXCEL = GetObject(, "Excel.Application")
 
-        With oEXCEL
-            If mWkBook.ExcelOpenWorkBook(pRptName) Then
-                If pSheetName <> "" Then
-                    .Sheets(pSheetName).Select()
+        Try
+            With oEXCEL
+                If mWkBook.ExcelOpenWorkBook(pRptName) Then
+                    If pSheetName <> "" Then
+                        .Sheets(pSheetName).Select()
+                    End If
+                    .Visible = True
+
+                    ' Minimized and then maximized, so the window is brought up in front before the
+                    ' preview.
+                    .WindowState = -4140
+                    .WindowState = -4137
+                    ' PrintPreview blocks until the user closes the preview. Only then is the workbook
+                    ' closed unsaved and Excel quit; Excel is quit also when the preview fails.
+                    .ActiveSheet.PrintPreview()
+
                 End If
-                .Visible = True
-
-                ' Minimized and then maximized, so the window is brought up in front before the
-                ' preview.
-                .WindowState = -4140
-                .WindowState = -4137
-                ' PrintPreview blocks until the user closes the preview. Only then is the workbook
-                ' closed unsaved and Excel quit.
-                .Sheets(pSheetName).PrintPreview()
-
-            End If
-        End With
-
-        With oEXCEL
-            mWkBook.ExcelCloseWorkBookNoSave()
-            .Quit()
-        End With
-        ' Releasing the COM reference lets the Excel process end after Quit.
-        If System.Runtime.InteropServices.Marshal.IsComObject(oEXCEL) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(oEXCEL)
-        GC.Collect()
-        oEXCEL = Nothing
+            End With
+        Finally
+            With oEXCEL
+                If Not (.ActiveWorkbook Is Nothing) Then mWkBook.ExcelCloseWorkBookNoSave()
+                .Quit()
+            End With
+            ' Releasing the COM reference lets the Excel process end after Quit.
+            If System.Runtime.InteropServices.Marshal.IsComObject(oEXCEL) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(oEXCEL)
+            GC.Collect()
+            oEXCEL = Nothing
+        End Try
 
     End Sub
 
@@ -394,7 +399,7 @@ Public Class clsExcel
         oEXCEL.ActiveWorkbook.Close(savechanges:=False)
     End Sub
 
-    Public Sub CopyPasteCellRange(ByVal strSourceSheet As String, ByVal strSourceCellRange As String, ByVal strTargetWorksheet As String, ByVal strTargetCellRange As String)
+    Public Sub CopyPasteCellRange(ByVal strSourceSheet As String, ByVal strSourceCellRange As String, ByVal strTargetWorksheet As String, ByVal strTargetCellRange As String, Optional ByVal pRetry As Boolean = True)
         Dim mRange As Microsoft.Office.Interop.Excel.Range
         Dim mWkSheet As Microsoft.Office.Interop.Excel.Worksheet
         Dim deRange As Microsoft.Office.Interop.Excel.Range
@@ -428,8 +433,8 @@ Public Class clsExcel
             deWkSheet = Nothing
 
             Clipboard.Clear()
-        Catch ex As Exception
-            CopyPasteCellRange(strSourceSheet, strSourceCellRange, strTargetWorksheet, strTargetCellRange)
+        Catch ex As Exception When pRetry
+            CopyPasteCellRange(strSourceSheet, strSourceCellRange, strTargetWorksheet, strTargetCellRange, False)
         End Try
     End Sub
 

@@ -126,8 +126,9 @@ Public Class frmClassBandList
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim i As Integer, II As Integer
 
-        ' The Temp collections are replaced on every OK, so they hold only this run's ticks.
-        ' CSELECT and BSELECT are only appended to here.
+        ' All four collections are replaced on every OK, so they hold only the ticks of this OK.
+        CSELECT = New Collection
+        BSELECT = New Collection
         TempCSELECT = New Collection
         TempBSELECT = New Collection
 
@@ -142,10 +143,11 @@ Public Class frmClassBandList
         Next
         For II = 0 To chkBSELECT.Items.Count - 1
             If chkBSELECT.GetItemChecked(II) = True Then
-                ' The "Blank Band" entry stands for an empty band value and is stored as "".
+                ' The "Blank Band" entry stands for an empty band value and is stored as "" in
+                ' BSELECT; TempBSELECT keeps the entry's text, so that the tick can be restored.
                 If chkBSELECT.Items(II).Trim = "Blank Band" Then
                     BSELECT.Add("")
-                    TempBSELECT.Add("")
+                    TempBSELECT.Add(chkBSELECT.Items(II).Trim)
                 Else
                     BSELECT.Add(chkBSELECT.Items(II).Trim)
                     TempBSELECT.Add(chkBSELECT.Items(II).Trim)

@@ -16,10 +16,13 @@ Namespace Excel
         ''' <summary>The range last copied to the clipboard, and the text it put there.</summary>
         Friend CopiedRange As Range, CopiedText As String
 
+        ''' <summary>Excel counts as installed when its class key is registered, as on Windows.</summary>
         Public Sub New()
+            Using mKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("Excel.Application")
+                If mKey Is Nothing Then Throw New COMException("Cannot create ActiveX component.")
+            End Using
             Workbooks = New Workbooks(Me)
             ActiveWindow = New Window(Me)
-            RunningObjects.Register(Me)
         End Sub
 
         Public ReadOnly Property Workbooks As Workbooks
@@ -69,7 +72,6 @@ Namespace Excel
 
         Public Sub Quit()
             Workbooks.Close()
-            RunningObjects.Revoke(Me)
         End Sub
     End Class
 

@@ -1,7 +1,7 @@
 Imports ClosedXML.Excel
 
 ''' <summary>
-''' clsExcel against the Excel stand-in, found by CreateObject and GetObject as the program finds it;
+''' clsExcel against the Excel stand-in, found by CreateObject as the program finds it;
 ''' each workbook is saved through clsExcel and read back with ClosedXML.
 ''' </summary>
 Public Class clsExcelTests
@@ -34,9 +34,11 @@ Public Class clsExcelTests
     End Sub
 
     <Fact>
-    Public Sub ExcelAppsExistWithTheStandIn()
+    Public Sub ExcelAppsExistLeavesARunningExcelAlone()
+        Dim mRunning As Object = ObviRa.oEXCEL
         Assert.True(xl.ExcelAppsExist())
         Assert.Null(ObviRa.oEXCEL)
+        Assert.NotNull(mRunning.ActiveWorkbook)
     End Sub
 
     <Fact>
@@ -80,6 +82,14 @@ Public Class clsExcelTests
         Assert.True(mSheet.Cell("D3").Style.Font.Bold)
         Assert.Equal("Marks", mSheet.Cell("A5").GetString())
         Assert.Equal(60.0, mSheet.Cell("B5").GetDouble())
+    End Sub
+
+    <Fact>
+    Public Sub CopyAndPasteToAMissingSheetOrCellFail()
+        Assert.ThrowsAny(Of Exception)(Sub() xl.CopyPasteCell("Sheet1", "A1", "Sheet9", "A1"))
+        Assert.ThrowsAny(Of Exception)(Sub() xl.CopyPasteCellRange("Sheet9", "A1", "Sheet2", "A1"))
+        Assert.ThrowsAny(Of Exception)(Sub() xl.PasteCell("Sheet9", "A1", "Total"))
+        Assert.ThrowsAny(Of Exception)(Sub() xl.PasteCell("not a cell", "Total"))
     End Sub
 
     <Fact>
@@ -149,9 +159,11 @@ Public Class clsExcelTests
     End Sub
 
     <Fact>
-    Public Sub SheetIsHidden()
+    Public Sub SheetIsHiddenOrShown()
         xl.SetSheetVisible("Sheet2", False)
+        xl.SetSheetVisible("Sheet1", True)
         Assert.Equal(XLWorksheetVisibility.Hidden, SavedSheet("Sheet2").Visibility)
+        Assert.Equal(XLWorksheetVisibility.Visible, SavedSheet("Sheet1").Visibility)
     End Sub
 
     <Fact>
@@ -168,8 +180,12 @@ Public Class clsExcelTests
         xl.ExcelCloseWorkBook()
 
         xl.PreviewReport(mFile, "Sheet2")
-
         Assert.Null(ObviRa.oEXCEL)
-        Assert.Throws(Of Exception)(Function() GetObject(, "Excel.Application"))
+        ' With no sheet named, the active sheet is shown.
+        xl.PreviewReport(mFile, "")
+        Assert.Null(ObviRa.oEXCEL)
+        ' Excel is quit also when the workbook cannot be opened.
+        Assert.ThrowsAny(Of Exception)(Sub() xl.PreviewReport(Path.Combine(mFolder, "missing.xlsx"), "Sheet1"))
+        Assert.Null(ObviRa.oEXCEL)
     End Sub
 End Class

@@ -70,6 +70,29 @@ Public Class frmMainTests
     End Sub
 
     <Fact>
+    Public Sub OKWithoutATickedClassIsRefusedAlsoAfterARefusal()
+        TestData.AddStudent("1A", "Gold", "Alice")
+        Dim mAccepted As New List(Of Boolean)
+        OnDialog(Of frmClassBandList)(Sub(d)
+                                          d.rbtClassBand.PerformClick()
+                                          d.chkCSELECT.SetItemChecked(0, True)
+                                          d.btnOK.PerformClick()
+                                          mAccepted.Add(d.OK)
+                                          d.chkCSELECT.SetItemChecked(0, False)
+                                          d.chkBSELECT.SetItemChecked(0, True)
+                                          d.btnOK.PerformClick()
+                                          mAccepted.Add(d.OK)
+                                          d.btnCANCEL.PerformClick()
+                                      End Sub)
+        OnDialog(Function(f) f.GetType().DeclaringType Is GetType(MessageBox), Sub(f) f.Close())
+        OnDialog(Function(f) f.GetType().DeclaringType Is GetType(MessageBox), Sub(f) f.Close())
+        frm.btnIndividual.PerformClick()
+
+        Assert.Equal(0, StepsLeft)
+        Assert.Equal({False, False}, mAccepted)
+    End Sub
+
+    <Fact>
     Public Sub WithoutClassesTheStudentsAreChosenByName()
         TestData.AddStudent("", "", "Alice")
         TestData.AddStudent(Nothing, "", "Ben")
