@@ -55,10 +55,9 @@ Public Class frmMain
 
         TempReport = pReport
         TempSelPrint = ReadFromINI("REPORT", mKey)
-        ' The dialogs append this run's choice to these.
+        ' The student dialogs append this run's choice to it; frmClassBandList replaces CSELECT and
+        ' BSELECT itself on OK.
         oSELECT = New Collection
-        CSELECT = New Collection
-        BSELECT = New Collection
         Using mAdapter As New rptSchDataSetTableAdapters.PIndividualTableAdapter
             mAdapter.Fill(mTable)
         End Using
