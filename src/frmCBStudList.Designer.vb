@@ -31,7 +31,7 @@ Partial Class frmCBStudList
         Me.btnCANCEL = New System.Windows.Forms.Button()
         Me.btnSELECTALL = New System.Windows.Forms.Button()
         Me.btnOK = New System.Windows.Forms.Button()
-        Me.blnUNCHECKALL = New System.Windows.Forms.Button()
+        Me.btnUNCHECKALL = New System.Windows.Forms.Button()
         Me.GroupBox1.SuspendLayout()
         CType(Me.dgvClass, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -175,20 +175,20 @@ Partial Class frmCBStudList
         Me.btnOK.Text = "OK"
         Me.btnOK.UseVisualStyleBackColor = False
         '
-        'blnUNCHECKALL
+        'btnUNCHECKALL
         '
-        Me.blnUNCHECKALL.BackColor = System.Drawing.Color.White
-        Me.blnUNCHECKALL.FlatAppearance.BorderColor = System.Drawing.Color.Gray
-        Me.blnUNCHECKALL.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
-        Me.blnUNCHECKALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.blnUNCHECKALL.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.blnUNCHECKALL.ForeColor = System.Drawing.Color.DimGray
-        Me.blnUNCHECKALL.Location = New System.Drawing.Point(100, 386)
-        Me.blnUNCHECKALL.Name = "blnUNCHECKALL"
-        Me.blnUNCHECKALL.Size = New System.Drawing.Size(95, 25)
-        Me.blnUNCHECKALL.TabIndex = 143
-        Me.blnUNCHECKALL.Text = "Uncheck All"
-        Me.blnUNCHECKALL.UseVisualStyleBackColor = False
+        Me.btnUNCHECKALL.BackColor = System.Drawing.Color.White
+        Me.btnUNCHECKALL.FlatAppearance.BorderColor = System.Drawing.Color.Gray
+        Me.btnUNCHECKALL.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
+        Me.btnUNCHECKALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnUNCHECKALL.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnUNCHECKALL.ForeColor = System.Drawing.Color.DimGray
+        Me.btnUNCHECKALL.Location = New System.Drawing.Point(100, 386)
+        Me.btnUNCHECKALL.Name = "btnUNCHECKALL"
+        Me.btnUNCHECKALL.Size = New System.Drawing.Size(95, 25)
+        Me.btnUNCHECKALL.TabIndex = 143
+        Me.btnUNCHECKALL.Text = "Uncheck All"
+        Me.btnUNCHECKALL.UseVisualStyleBackColor = False
         '
         'frmCBStudList
         '
@@ -199,7 +199,7 @@ Partial Class frmCBStudList
         Me.Controls.Add(Me.btnCANCEL)
         Me.Controls.Add(Me.btnSELECTALL)
         Me.Controls.Add(Me.btnOK)
-        Me.Controls.Add(Me.blnUNCHECKALL)
+        Me.Controls.Add(Me.btnUNCHECKALL)
         Me.Controls.Add(Me.dgvClass)
         Me.Controls.Add(Me.GroupBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -225,5 +225,5 @@ Partial Class frmCBStudList
     Friend WithEvents btnCANCEL As Button
     Friend WithEvents btnSELECTALL As Button
     Friend WithEvents btnOK As Button
-    Friend WithEvents blnUNCHECKALL As Button
+    Friend WithEvents btnUNCHECKALL As Button
 End Class

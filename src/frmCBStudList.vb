@@ -55,7 +55,7 @@ Public Class frmCBStudList
             Next
         End With
     End Sub
-    Private Sub blnUNCHECKALL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles blnUNCHECKALL.Click
+    Private Sub btnUNCHECKALL_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnUNCHECKALL.Click
         With dgvClass
             For I As Int16 = 0 To .Rows.Count - 1
                 .Item(2, I).Value = False

@@ -27,11 +27,11 @@ Partial Class frmClassBandList
         Me.pnlBUTTON = New System.Windows.Forms.Panel
         Me.btnOK = New System.Windows.Forms.Button
         Me.gbClass = New System.Windows.Forms.GroupBox
-        Me.blnCUNCHECKALL = New System.Windows.Forms.Button
+        Me.btnCUNCHECKALL = New System.Windows.Forms.Button
         Me.btnCSELECTALL = New System.Windows.Forms.Button
         Me.chkCSELECT = New System.Windows.Forms.CheckedListBox
         Me.gbBand = New System.Windows.Forms.GroupBox
-        Me.blnBUNCHECKALL = New System.Windows.Forms.Button
+        Me.btnBUNCHECKALL = New System.Windows.Forms.Button
         Me.btnBSELECTALL = New System.Windows.Forms.Button
         Me.chkBSELECT = New System.Windows.Forms.CheckedListBox
         Me.GroupBox1.SuspendLayout()
@@ -131,7 +131,7 @@ Partial Class frmClassBandList
         '
         'gbClass
         '
-        Me.gbClass.Controls.Add(Me.blnCUNCHECKALL)
+        Me.gbClass.Controls.Add(Me.btnCUNCHECKALL)
         Me.gbClass.Controls.Add(Me.btnCSELECTALL)
         Me.gbClass.Controls.Add(Me.chkCSELECT)
         Me.gbClass.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -143,20 +143,20 @@ Partial Class frmClassBandList
         Me.gbClass.TabStop = False
         Me.gbClass.Text = "Class (s) :"
         '
-        'blnCUNCHECKALL
+        'btnCUNCHECKALL
         '
-        Me.blnCUNCHECKALL.BackColor = System.Drawing.Color.White
-        Me.blnCUNCHECKALL.FlatAppearance.BorderColor = System.Drawing.Color.Gray
-        Me.blnCUNCHECKALL.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
-        Me.blnCUNCHECKALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.blnCUNCHECKALL.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.blnCUNCHECKALL.ForeColor = System.Drawing.Color.DimGray
-        Me.blnCUNCHECKALL.Location = New System.Drawing.Point(7, 248)
-        Me.blnCUNCHECKALL.Name = "blnCUNCHECKALL"
-        Me.blnCUNCHECKALL.Size = New System.Drawing.Size(121, 25)
-        Me.blnCUNCHECKALL.TabIndex = 11
-        Me.blnCUNCHECKALL.Text = "Uncheck All"
-        Me.blnCUNCHECKALL.UseVisualStyleBackColor = False
+        Me.btnCUNCHECKALL.BackColor = System.Drawing.Color.White
+        Me.btnCUNCHECKALL.FlatAppearance.BorderColor = System.Drawing.Color.Gray
+        Me.btnCUNCHECKALL.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
+        Me.btnCUNCHECKALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnCUNCHECKALL.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCUNCHECKALL.ForeColor = System.Drawing.Color.DimGray
+        Me.btnCUNCHECKALL.Location = New System.Drawing.Point(7, 248)
+        Me.btnCUNCHECKALL.Name = "btnCUNCHECKALL"
+        Me.btnCUNCHECKALL.Size = New System.Drawing.Size(121, 25)
+        Me.btnCUNCHECKALL.TabIndex = 11
+        Me.btnCUNCHECKALL.Text = "Uncheck All"
+        Me.btnCUNCHECKALL.UseVisualStyleBackColor = False
         '
         'btnCSELECTALL
         '
@@ -191,7 +191,7 @@ Partial Class frmClassBandList
         '
         'gbBand
         '
-        Me.gbBand.Controls.Add(Me.blnBUNCHECKALL)
+        Me.gbBand.Controls.Add(Me.btnBUNCHECKALL)
         Me.gbBand.Controls.Add(Me.btnBSELECTALL)
         Me.gbBand.Controls.Add(Me.chkBSELECT)
         Me.gbBand.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -203,20 +203,20 @@ Partial Class frmClassBandList
         Me.gbBand.TabStop = False
         Me.gbBand.Text = "Band (s) :"
         '
-        'blnBUNCHECKALL
+        'btnBUNCHECKALL
         '
-        Me.blnBUNCHECKALL.BackColor = System.Drawing.Color.White
-        Me.blnBUNCHECKALL.FlatAppearance.BorderColor = System.Drawing.Color.Gray
-        Me.blnBUNCHECKALL.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
-        Me.blnBUNCHECKALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.blnBUNCHECKALL.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.blnBUNCHECKALL.ForeColor = System.Drawing.Color.DimGray
-        Me.blnBUNCHECKALL.Location = New System.Drawing.Point(6, 248)
-        Me.blnBUNCHECKALL.Name = "blnBUNCHECKALL"
-        Me.blnBUNCHECKALL.Size = New System.Drawing.Size(121, 25)
-        Me.blnBUNCHECKALL.TabIndex = 11
-        Me.blnBUNCHECKALL.Text = "Uncheck All"
-        Me.blnBUNCHECKALL.UseVisualStyleBackColor = False
+        Me.btnBUNCHECKALL.BackColor = System.Drawing.Color.White
+        Me.btnBUNCHECKALL.FlatAppearance.BorderColor = System.Drawing.Color.Gray
+        Me.btnBUNCHECKALL.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
+        Me.btnBUNCHECKALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnBUNCHECKALL.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBUNCHECKALL.ForeColor = System.Drawing.Color.DimGray
+        Me.btnBUNCHECKALL.Location = New System.Drawing.Point(6, 248)
+        Me.btnBUNCHECKALL.Name = "btnBUNCHECKALL"
+        Me.btnBUNCHECKALL.Size = New System.Drawing.Size(121, 25)
+        Me.btnBUNCHECKALL.TabIndex = 11
+        Me.btnBUNCHECKALL.Text = "Uncheck All"
+        Me.btnBUNCHECKALL.UseVisualStyleBackColor = False
         '
         'btnBSELECTALL
         '
@@ -284,11 +284,11 @@ Partial Class frmClassBandList
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents rbtClassBand As System.Windows.Forms.RadioButton
     Friend WithEvents gbClass As System.Windows.Forms.GroupBox
-    Friend WithEvents blnCUNCHECKALL As System.Windows.Forms.Button
+    Friend WithEvents btnCUNCHECKALL As System.Windows.Forms.Button
     Friend WithEvents btnCSELECTALL As System.Windows.Forms.Button
     Friend WithEvents chkCSELECT As System.Windows.Forms.CheckedListBox
     Friend WithEvents gbBand As System.Windows.Forms.GroupBox
-    Friend WithEvents blnBUNCHECKALL As System.Windows.Forms.Button
+    Friend WithEvents btnBUNCHECKALL As System.Windows.Forms.Button
     Friend WithEvents btnBSELECTALL As System.Windows.Forms.Button
     Friend WithEvents chkBSELECT As System.Windows.Forms.CheckedListBox
 End Class

@@ -215,7 +215,7 @@ Public Class frmClassBandList
         LST = Nothing
     End Sub
 
-    Private Sub blnCUNCHECKALL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles blnCUNCHECKALL.Click
+    Private Sub btnCUNCHECKALL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCUNCHECKALL.Click
         Dim C As Short
         Dim LST As CheckedListBox
         LST = Me.chkCSELECT
@@ -235,7 +235,7 @@ Public Class frmClassBandList
         LST = Nothing
     End Sub
 
-    Private Sub blnBUNCHECKALL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles blnBUNCHECKALL.Click
+    Private Sub btnBUNCHECKALL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBUNCHECKALL.Click
         Dim C As Short
         Dim LST As CheckedListBox
         LST = Me.chkBSELECT

@@ -21,7 +21,7 @@ Partial Class frmSELECT
     Private Sub InitializeComponent()
         Me.btnSELECTALL = New System.Windows.Forms.Button
         Me.chkLBSELECT = New System.Windows.Forms.CheckedListBox
-        Me.blnUNCHECKALL = New System.Windows.Forms.Button
+        Me.btnUNCHECKALL = New System.Windows.Forms.Button
         Me.btnOK = New System.Windows.Forms.Button
         Me.btnCANCEL = New System.Windows.Forms.Button
         Me.pnlBUTTON = New System.Windows.Forms.Panel
@@ -63,20 +63,20 @@ Partial Class frmSELECT
         Me.chkLBSELECT.Size = New System.Drawing.Size(270, 352)
         Me.chkLBSELECT.TabIndex = 2
         '
-        'blnUNCHECKALL
+        'btnUNCHECKALL
         '
-        Me.blnUNCHECKALL.BackColor = System.Drawing.Color.White
-        Me.blnUNCHECKALL.FlatAppearance.BorderColor = System.Drawing.Color.Gray
-        Me.blnUNCHECKALL.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
-        Me.blnUNCHECKALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.blnUNCHECKALL.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.blnUNCHECKALL.ForeColor = System.Drawing.Color.DimGray
-        Me.blnUNCHECKALL.Location = New System.Drawing.Point(70, 0)
-        Me.blnUNCHECKALL.Name = "blnUNCHECKALL"
-        Me.blnUNCHECKALL.Size = New System.Drawing.Size(81, 25)
-        Me.blnUNCHECKALL.TabIndex = 3
-        Me.blnUNCHECKALL.Text = "Uncheck All"
-        Me.blnUNCHECKALL.UseVisualStyleBackColor = False
+        Me.btnUNCHECKALL.BackColor = System.Drawing.Color.White
+        Me.btnUNCHECKALL.FlatAppearance.BorderColor = System.Drawing.Color.Gray
+        Me.btnUNCHECKALL.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Gold
+        Me.btnUNCHECKALL.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnUNCHECKALL.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnUNCHECKALL.ForeColor = System.Drawing.Color.DimGray
+        Me.btnUNCHECKALL.Location = New System.Drawing.Point(70, 0)
+        Me.btnUNCHECKALL.Name = "btnUNCHECKALL"
+        Me.btnUNCHECKALL.Size = New System.Drawing.Size(81, 25)
+        Me.btnUNCHECKALL.TabIndex = 3
+        Me.btnUNCHECKALL.Text = "Uncheck All"
+        Me.btnUNCHECKALL.UseVisualStyleBackColor = False
         '
         'btnOK
         '
@@ -113,7 +113,7 @@ Partial Class frmSELECT
         Me.pnlBUTTON.Controls.Add(Me.btnCANCEL)
         Me.pnlBUTTON.Controls.Add(Me.btnSELECTALL)
         Me.pnlBUTTON.Controls.Add(Me.btnOK)
-        Me.pnlBUTTON.Controls.Add(Me.blnUNCHECKALL)
+        Me.pnlBUTTON.Controls.Add(Me.btnUNCHECKALL)
         Me.pnlBUTTON.Location = New System.Drawing.Point(2, 434)
         Me.pnlBUTTON.Name = "pnlBUTTON"
         Me.pnlBUTTON.Size = New System.Drawing.Size(271, 25)
@@ -182,7 +182,7 @@ Partial Class frmSELECT
     End Sub
     Friend WithEvents btnSELECTALL As System.Windows.Forms.Button
     Friend WithEvents chkLBSELECT As System.Windows.Forms.CheckedListBox
-    Friend WithEvents blnUNCHECKALL As System.Windows.Forms.Button
+    Friend WithEvents btnUNCHECKALL As System.Windows.Forms.Button
     Friend WithEvents btnOK As System.Windows.Forms.Button
     Friend WithEvents btnCANCEL As System.Windows.Forms.Button
     Friend WithEvents pnlBUTTON As System.Windows.Forms.Panel

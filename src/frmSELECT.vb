@@ -65,7 +65,7 @@ Public Class frmSELECT
         End With
     End Sub
 
-    Private Sub blnUNCHECKALL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles blnUNCHECKALL.Click
+    Private Sub btnUNCHECKALL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUNCHECKALL.Click
         With chkLBSELECT
             Dim I As Int16
             For I = 0 To .Items.Count - 1
