@@ -48,7 +48,7 @@ Public Class frmCBStudList
             MsgBox("Student Seclection Not Found !!")
         End If
     End Sub
-    Private Sub btnSELECTALL_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSELECTALL.Click
+    Private Sub btnSELECTALL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSELECTALL.Click
         With dgvClass
             For I As Int16 = 0 To .Rows.Count - 1
                 .Item(2, I).Value = True

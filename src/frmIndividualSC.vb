@@ -4,11 +4,11 @@ Imports System.Media
 
 Public Class frmIndividualSC
 
-    Private Sub frmIndividual_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmIndividualSC_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
 
-    Private Sub frmIndividual_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmIndividualSC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Both tables are filled before RefreshReport because the two bound report sources read
         ' them when rendering.
         Me.PTitleTableAdapter.Fill(Me.rptSchDataSet.PTitle)
