@@ -20,9 +20,9 @@ Partial Class frmCBStudList
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.rbtFast = New System.Windows.Forms.RadioButton()
+        Me.rbtPrint = New System.Windows.Forms.RadioButton()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.rbtNormal = New System.Windows.Forms.RadioButton()
+        Me.rbtExcel = New System.Windows.Forms.RadioButton()
         Me.dgvClass = New System.Windows.Forms.DataGridView()
         Me.colClass = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.colBand = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -36,22 +36,22 @@ Partial Class frmCBStudList
         CType(Me.dgvClass, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'rbtFast
+        'rbtPrint
         '
-        Me.rbtFast.AutoSize = True
-        Me.rbtFast.Location = New System.Drawing.Point(9, 45)
-        Me.rbtFast.Name = "rbtFast"
-        Me.rbtFast.Size = New System.Drawing.Size(95, 19)
-        Me.rbtFast.TabIndex = 1
-        Me.rbtFast.TabStop = True
-        Me.rbtFast.Text = "Print Format"
-        Me.rbtFast.UseVisualStyleBackColor = True
+        Me.rbtPrint.AutoSize = True
+        Me.rbtPrint.Location = New System.Drawing.Point(9, 45)
+        Me.rbtPrint.Name = "rbtPrint"
+        Me.rbtPrint.Size = New System.Drawing.Size(95, 19)
+        Me.rbtPrint.TabIndex = 1
+        Me.rbtPrint.TabStop = True
+        Me.rbtPrint.Text = "Print Format"
+        Me.rbtPrint.UseVisualStyleBackColor = True
         '
         'GroupBox1
         '
         Me.GroupBox1.BackColor = System.Drawing.Color.LemonChiffon
-        Me.GroupBox1.Controls.Add(Me.rbtFast)
-        Me.GroupBox1.Controls.Add(Me.rbtNormal)
+        Me.GroupBox1.Controls.Add(Me.rbtPrint)
+        Me.GroupBox1.Controls.Add(Me.rbtExcel)
         Me.GroupBox1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox1.Location = New System.Drawing.Point(2, 0)
         Me.GroupBox1.Name = "GroupBox1"
@@ -60,16 +60,16 @@ Partial Class frmCBStudList
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Choose One"
         '
-        'rbtNormal
+        'rbtExcel
         '
-        Me.rbtNormal.AutoSize = True
-        Me.rbtNormal.Location = New System.Drawing.Point(9, 20)
-        Me.rbtNormal.Name = "rbtNormal"
-        Me.rbtNormal.Size = New System.Drawing.Size(113, 19)
-        Me.rbtNormal.TabIndex = 0
-        Me.rbtNormal.TabStop = True
-        Me.rbtNormal.Text = "Export To Excel"
-        Me.rbtNormal.UseVisualStyleBackColor = True
+        Me.rbtExcel.AutoSize = True
+        Me.rbtExcel.Location = New System.Drawing.Point(9, 20)
+        Me.rbtExcel.Name = "rbtExcel"
+        Me.rbtExcel.Size = New System.Drawing.Size(113, 19)
+        Me.rbtExcel.TabIndex = 0
+        Me.rbtExcel.TabStop = True
+        Me.rbtExcel.Text = "Export To Excel"
+        Me.rbtExcel.UseVisualStyleBackColor = True
         '
         'dgvClass
         '
@@ -214,9 +214,9 @@ Partial Class frmCBStudList
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents rbtFast As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtPrint As System.Windows.Forms.RadioButton
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents rbtNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtExcel As System.Windows.Forms.RadioButton
     Friend WithEvents dgvClass As System.Windows.Forms.DataGridView
     Friend WithEvents colClass As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents colBand As System.Windows.Forms.DataGridViewTextBoxColumn

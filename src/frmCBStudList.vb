@@ -32,13 +32,13 @@ Public Class frmCBStudList
             Next
         End With
         If oSELECT.Count > 0 Then
-            If rbtNormal.Checked Then
+            If rbtExcel.Checked Then
                 ' An empty value stores Excel export and "P" stores print format; only reports "I"
                 ' and "IM" save a choice.
                 If TempReport = "I" Then WriteToINI("REPORT", "Indv", "")
                 If TempReport = "IM" Then WriteToINI("REPORT", "IndvImg", "")
             End If
-            If rbtFast.Checked Then
+            If rbtPrint.Checked Then
                 If TempReport = "I" Then WriteToINI("REPORT", "Indv", "P")
                 If TempReport = "IM" Then WriteToINI("REPORT", "IndvImg", "P")
             End If
@@ -65,10 +65,10 @@ Public Class frmCBStudList
     Private Sub frmCBStudList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any non-empty value selects print format.
         If TempSelPrint <> "" Then
-            rbtNormal.Checked = False
-            rbtFast.Checked = True
+            rbtExcel.Checked = False
+            rbtPrint.Checked = True
         Else
-            rbtNormal.Checked = True
+            rbtExcel.Checked = True
         End If
 
         Call SetOldStudSelection()

@@ -26,8 +26,8 @@ Partial Class frmSELECT
         Me.btnCANCEL = New System.Windows.Forms.Button
         Me.pnlBUTTON = New System.Windows.Forms.Panel
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.rbtFast = New System.Windows.Forms.RadioButton
-        Me.rbtNormal = New System.Windows.Forms.RadioButton
+        Me.rbtPrint = New System.Windows.Forms.RadioButton
+        Me.rbtExcel = New System.Windows.Forms.RadioButton
         Me.pnlBUTTON.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -121,8 +121,8 @@ Partial Class frmSELECT
         '
         'GroupBox1
         '
-        Me.GroupBox1.Controls.Add(Me.rbtFast)
-        Me.GroupBox1.Controls.Add(Me.rbtNormal)
+        Me.GroupBox1.Controls.Add(Me.rbtPrint)
+        Me.GroupBox1.Controls.Add(Me.rbtExcel)
         Me.GroupBox1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox1.Location = New System.Drawing.Point(3, 0)
         Me.GroupBox1.Name = "GroupBox1"
@@ -131,27 +131,27 @@ Partial Class frmSELECT
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Choose One"
         '
-        'rbtFast
+        'rbtPrint
         '
-        Me.rbtFast.AutoSize = True
-        Me.rbtFast.Location = New System.Drawing.Point(9, 45)
-        Me.rbtFast.Name = "rbtFast"
-        Me.rbtFast.Size = New System.Drawing.Size(95, 19)
-        Me.rbtFast.TabIndex = 1
-        Me.rbtFast.TabStop = True
-        Me.rbtFast.Text = "Print Format"
-        Me.rbtFast.UseVisualStyleBackColor = True
+        Me.rbtPrint.AutoSize = True
+        Me.rbtPrint.Location = New System.Drawing.Point(9, 45)
+        Me.rbtPrint.Name = "rbtPrint"
+        Me.rbtPrint.Size = New System.Drawing.Size(95, 19)
+        Me.rbtPrint.TabIndex = 1
+        Me.rbtPrint.TabStop = True
+        Me.rbtPrint.Text = "Print Format"
+        Me.rbtPrint.UseVisualStyleBackColor = True
         '
-        'rbtNormal
+        'rbtExcel
         '
-        Me.rbtNormal.AutoSize = True
-        Me.rbtNormal.Location = New System.Drawing.Point(9, 20)
-        Me.rbtNormal.Name = "rbtNormal"
-        Me.rbtNormal.Size = New System.Drawing.Size(113, 19)
-        Me.rbtNormal.TabIndex = 0
-        Me.rbtNormal.TabStop = True
-        Me.rbtNormal.Text = "Export To Excel"
-        Me.rbtNormal.UseVisualStyleBackColor = True
+        Me.rbtExcel.AutoSize = True
+        Me.rbtExcel.Location = New System.Drawing.Point(9, 20)
+        Me.rbtExcel.Name = "rbtExcel"
+        Me.rbtExcel.Size = New System.Drawing.Size(113, 19)
+        Me.rbtExcel.TabIndex = 0
+        Me.rbtExcel.TabStop = True
+        Me.rbtExcel.Text = "Export To Excel"
+        Me.rbtExcel.UseVisualStyleBackColor = True
         '
         'frmSELECT
         '
@@ -187,6 +187,6 @@ Partial Class frmSELECT
     Friend WithEvents btnCANCEL As System.Windows.Forms.Button
     Friend WithEvents pnlBUTTON As System.Windows.Forms.Panel
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents rbtFast As System.Windows.Forms.RadioButton
-    Friend WithEvents rbtNormal As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtPrint As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtExcel As System.Windows.Forms.RadioButton
 End Class

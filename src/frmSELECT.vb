@@ -36,11 +36,11 @@ Public Class frmSELECT
         End With
         ' With nothing in oSELECT the dialog stays open and the INI is left unchanged.
         If oSELECT.Count > 0 Then
-            If rbtNormal.Checked = True Then
+            If rbtExcel.Checked = True Then
                 If TempReport = "I" Then WriteToINI("REPORT", "Indv", "")
                 If TempReport = "IM" Then WriteToINI("REPORT", "IndvImg", "")
             End If
-            If rbtFast.Checked = True Then
+            If rbtPrint.Checked = True Then
                 If TempReport = "I" Then WriteToINI("REPORT", "Indv", "P")
                 If TempReport = "IM" Then WriteToINI("REPORT", "IndvImg", "P")
             End If
@@ -79,10 +79,10 @@ Public Class frmSELECT
     ''' </summary>
     Private Sub frmSELECT_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If TempSelPrint <> "" Then
-            rbtNormal.Checked = False
-            rbtFast.Checked = True
+            rbtExcel.Checked = False
+            rbtPrint.Checked = True
         Else
-            rbtNormal.Checked = True
+            rbtExcel.Checked = True
         End If
 
         SetOldStudSelection()
@@ -109,19 +109,19 @@ Public Class frmSELECT
     ''' Each option handler forces the other to the opposite state, so exactly one option stays
     ''' checked.
     ''' </summary>
-    Private Sub rbtNormal_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtNormal.CheckedChanged
-        If rbtNormal.Checked = True Then
-            rbtFast.Checked = False
+    Private Sub rbtExcel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtExcel.CheckedChanged
+        If rbtExcel.Checked = True Then
+            rbtPrint.Checked = False
         Else
-            rbtFast.Checked = True
+            rbtPrint.Checked = True
         End If
     End Sub
 
-    Private Sub rbtFast_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtFast.CheckedChanged
-        If rbtFast.Checked = True Then
-            rbtNormal.Checked = False
+    Private Sub rbtPrint_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtPrint.CheckedChanged
+        If rbtPrint.Checked = True Then
+            rbtExcel.Checked = False
         Else
-            rbtNormal.Checked = True
+            rbtExcel.Checked = True
         End If
     End Sub
 End Class

@@ -35,7 +35,7 @@ Public Class frmMainTests
                                       End Sub)
         OnDialog(Of frmCBStudList)(Sub(d)
                                        Assert.Equal(2, d.dgvClass.Rows.Count)
-                                       d.rbtFast.Checked = True
+                                       d.rbtPrint.Checked = True
                                        d.dgvClass.Item(2, 1).Value = True
                                        d.btnOK.PerformClick()
                                    End Sub)
@@ -101,7 +101,7 @@ Public Class frmMainTests
         OnDialog(Function(f) f.GetType().DeclaringType Is GetType(MessageBox), Sub(f) f.Close())
         OnDialog(Of frmSELECT)(Sub(d)
                                    d.chkLBSELECT.SetItemChecked(d.chkLBSELECT.Items.IndexOf("Ben"), True)
-                                   d.rbtFast.Checked = True
+                                   d.rbtPrint.Checked = True
                                    d.btnOK.PerformClick()
                                End Sub)
         frm.btnIndividualSC.PerformClick()
@@ -140,16 +140,16 @@ Public Class frmMainTests
     Public Sub TheLastChoiceIsRestoredOnTheNextRunAndAfterARestart()
         TestData.AddStudent("", "", "Alice")
         TestData.AddStudent("", "", "Ben")
-        Dim mFast As New List(Of Boolean), mTicked As New List(Of String())
+        Dim mPrint As New List(Of Boolean), mTicked As New List(Of String())
         OnDialog(Of frmSELECT)(Sub(d)
                                    d.chkLBSELECT.SetItemChecked(1, True)
-                                   d.rbtFast.Checked = True
+                                   d.rbtPrint.Checked = True
                                    d.btnOK.PerformClick()
                                End Sub)
         frm.btnIndividual.PerformClick()
         For mRun As Integer = 1 To 2
             OnDialog(Of frmSELECT)(Sub(d)
-                                       mFast.Add(d.rbtFast.Checked)
+                                       mPrint.Add(d.rbtPrint.Checked)
                                        mTicked.Add(d.chkLBSELECT.CheckedItems.Cast(Of String).ToArray())
                                        d.btnCANCEL.PerformClick()
                                    End Sub)
@@ -161,7 +161,7 @@ Public Class frmMainTests
             INIfileName = Path.Combine(mFolder, "ObviRa.ini")
         Next
 
-        Assert.Equal({True, True}, mFast)
+        Assert.Equal({True, True}, mPrint)
         Assert.Equal({"Ben"}, mTicked(0))
         Assert.Empty(mTicked(1))
     End Sub
