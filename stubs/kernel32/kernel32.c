@@ -14,8 +14,11 @@
 #include <string.h>
 #include <strings.h>
 
-/* Copies the line [from, to) without surrounding blanks into out (at most size - 1 characters). */
-static void trimmed(const char *from, const char *to, char *out, size_t size)
+/*
+ * Copies the text [from, to) without surrounding blanks into out (at most size - 1 characters);
+ * returns the number of characters copied.
+ */
+static size_t trimmed(const char *from, const char *to, char *out, size_t size)
 {
     size_t len;
     while (from < to && isspace((unsigned char)*from)) from++;
@@ -24,6 +27,7 @@ static void trimmed(const char *from, const char *to, char *out, size_t size)
     if (len >= size) len = size - 1;
     memcpy(out, from, len);
     out[len] = '\0';
+    return len;
 }
 
 static char *read_file(const char *name, long *length)
@@ -105,12 +109,7 @@ int GetPrivateProfileStringA(const char *section, const char *key, const char *d
             to = line_end;
         }
     }
-    while (from < to && isspace((unsigned char)*from)) from++;
-    while (to > from && isspace((unsigned char)to[-1])) to--;
-    copied = (int)(to - from);
-    if (copied > size - 1) copied = size - 1;
-    memcpy(returned, from, (size_t)copied);
-    returned[copied] = '\0';
+    copied = (int)trimmed(from, to, returned, (size_t)size);
     free(text);
     return copied;
 }
